@@ -24,14 +24,19 @@ Public Class frmStationery
         My.Settings.Save()
     End Sub
     Private Sub frmVenues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' DateValue keeps only the date part of the saved text.
-        Dim dtprintingcards1 As Date = DateValue(My.Settings.stationery_printingcards_wedding)
-        If IsDate(dtprintingcards1) Then
-            dtprintingcards.Value = dtprintingcards1
+        ' DateValue keeps only the date part of the saved text; an empty stored date skips parsing
+        ' and leaves the picker at its default value.
+        If My.Settings.stationery_printingcards_wedding.Length > 0 Then
+            Dim dtprintingcards1 As Date = DateValue(My.Settings.stationery_printingcards_wedding)
+            If IsDate(dtprintingcards1) Then
+                dtprintingcards.Value = dtprintingcards1
+            End If
         End If
-        Dim dtdistributingofcards1 As Date = DateValue(My.Settings.stationery_distributingcards_wedding)
-        If IsDate(dtdistributingofcards1) Then
-            dtdistributingofcards.Value = dtdistributingofcards1
+        If My.Settings.stationery_distributingcards_wedding.Length > 0 Then
+            Dim dtdistributingofcards1 As Date = DateValue(My.Settings.stationery_distributingcards_wedding)
+            If IsDate(dtdistributingofcards1) Then
+                dtdistributingofcards.Value = dtdistributingofcards1
+            End If
         End If
 
         TextBox7.Text = My.Settings.stationery_programofevents_wedding

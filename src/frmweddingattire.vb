@@ -106,9 +106,6 @@ Public Class frmWeddingAttire
 
         TextBox14.Text = My.Settings.attire_bridalshops
         TextBox13.Text = My.Settings.attire_contactsatbridalshops
-        txtLinkWebsite.Text = My.Settings.attire_website_wedding
-
-
         If My.Settings.attire_website_wedding.ToString <> String.Empty Then
             txtLinkWebsite.Text = My.Settings.attire_website_wedding.ToString
         End If
