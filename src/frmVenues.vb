@@ -23,7 +23,9 @@ Public Class frmVenues
 
     Private Sub frmVenues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txttown.Text = My.Settings.venue_town_wedding
-        chkindoor.Checked = CBool(My.Settings.venue_indooroutdoor_wedding)
+        If My.Settings.venue_indooroutdoor_wedding <> String.Empty Then
+            chkindoor.Checked = CBool(My.Settings.venue_indooroutdoor_wedding)
+        End If
         txtplaces.Text = My.Settings.venue_places_wedding
         txtisdayfree.Text = My.Settings.venue_isdayfree_wedding
         txtpersonincharge.Text = My.Settings.venue_personincharge_wedding

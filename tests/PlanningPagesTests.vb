@@ -5,7 +5,13 @@ Public Class PlanningPagesTests
 
     <Test>
     Public Sub VenuesKeepTheirEntries()
+        ' Mono's My.Settings.Save, as the start-up dialog calls it, stores the unread indoor setting as "".
+        Global.EasyPlanner.My.Settings.venue_places_wedding = "Town hall"
+        Global.EasyPlanner.My.Settings.venue_indooroutdoor_wedding = String.Empty
         Dim page = Open(Of frmVenues)()
+        Assert.AreEqual("Town hall", page.txtplaces.Text)
+        Assert.IsFalse(page.chkindoor.Checked)
+
         page.txttown.Text = "Lusaka"
         page.chkindoor.Checked = True
         page.txtplaces.Text = "Garden hall"
