@@ -24,15 +24,15 @@ Public Class frmStationery
         My.Settings.Save()
     End Sub
     Private Sub frmVenues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' DateValue keeps only the date part of the saved text; an empty stored date skips parsing
-        ' and leaves the picker at its default value.
-        If My.Settings.stationery_printingcards_wedding.Length > 0 Then
+        ' DateValue keeps only the date part of the saved text; a stored date that is empty or doesn't
+        ' read as a date in the current culture skips parsing and leaves the picker at its default value.
+        If IsDate(My.Settings.stationery_printingcards_wedding) Then
             Dim dtprintingcards1 As Date = DateValue(My.Settings.stationery_printingcards_wedding)
             If IsDate(dtprintingcards1) Then
                 dtprintingcards.Value = dtprintingcards1
             End If
         End If
-        If My.Settings.stationery_distributingcards_wedding.Length > 0 Then
+        If IsDate(My.Settings.stationery_distributingcards_wedding) Then
             Dim dtdistributingofcards1 As Date = DateValue(My.Settings.stationery_distributingcards_wedding)
             If IsDate(dtdistributingofcards1) Then
                 dtdistributingofcards.Value = dtdistributingofcards1
@@ -59,7 +59,7 @@ Public Class frmStationery
 
         Dim percentage As Single = (counted / 2) * 100
         ProgressBar1.Value = CInt(percentage)
-        Return calculated
+        Return percentage
     End Function
 
     Private Sub TextBox7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.LostFocus

@@ -164,7 +164,7 @@ Public Class frmWeddingAttire
 
         ProgressBar1.Value = result_1
 
-        Return PercentageStatus
+        Return result_1
     End Function
 
     ''' <summary>

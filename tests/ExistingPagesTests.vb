@@ -24,6 +24,24 @@ Public Class ExistingPagesTests
     End Sub
 
     <Test>
+    Public Sub StationeryReopensAfterTheCultureChanged()
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Dim page = Open(Of frmStationery)()
+            page.dtprintingcards.Value = New Date(2015, 12, 31)
+            page.TextBox7.Text = "Church, then reception"
+            page.savemysettings()
+
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Dim again = Open(Of frmStationery)()
+            Assert.AreEqual("Church, then reception", again.TextBox7.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
+    End Sub
+
+    <Test>
     Public Sub StationeryKeepsTheDefaultLinkWhenNoneIsSaved()
         Dim page = Open(Of frmStationery)()
         StringAssert.Contains("http://planner-site.example/", page.txtLinkWebsite.Text)
