@@ -52,7 +52,6 @@ Public Class frmStationery
     ''' 2) * 100 = 50.
     ''' </summary>
     Public Function calculatePercentageStatus() As Single
-        Dim calculated As Single
         Dim counted As Single = 0
         If TextBox7.Text.Length > 0 Then counted += 1
         If TextBox1.Text.Length > 0 Then counted += 1

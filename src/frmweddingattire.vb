@@ -123,7 +123,6 @@ Public Class frmWeddingAttire
     ''' typed variants add nothing.
     ''' </summary>
     Public Function calculatePercentageStatus() As Single
-        Dim PercentageStatus As Single
         ''grab the current value then do calculations. percentage buddy
 
         Dim total_done As Single = 0.0
