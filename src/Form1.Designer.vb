@@ -25,8 +25,8 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HhhToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PlanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WeddingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VenuesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MusicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FilmingAndToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StationeryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -46,9 +46,9 @@ Partial Class Form1
         Me.piccards = New System.Windows.Forms.PictureBox()
         Me.picpa = New System.Windows.Forms.PictureBox()
         Me.pictransport = New System.Windows.Forms.PictureBox()
-        Me.picvenue2 = New System.Windows.Forms.PictureBox()
-        Me.piccamera = New System.Windows.Forms.PictureBox()
         Me.picvenue = New System.Windows.Forms.PictureBox()
+        Me.piccamera = New System.Windows.Forms.PictureBox()
+        Me.picreport = New System.Windows.Forms.PictureBox()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picWeddingAttire, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -56,14 +56,14 @@ Partial Class Form1
         CType(Me.piccards, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picpa, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pictransport, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.picvenue2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.piccamera, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picvenue, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.piccamera, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picreport, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HhhToolStripMenuItem, Me.BirthdayToolStripMenuItem, Me.KitchenPartyToolStripMenuItem, Me.OtherFunctionToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.WeddingToolStripMenuItem, Me.BirthdayToolStripMenuItem, Me.KitchenPartyToolStripMenuItem, Me.OtherFunctionToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(863, 24)
@@ -83,18 +83,18 @@ Partial Class Form1
         Me.QuitToolStripMenuItem.Size = New System.Drawing.Size(97, 22)
         Me.QuitToolStripMenuItem.Text = "Quit"
         '
-        'HhhToolStripMenuItem
+        'WeddingToolStripMenuItem
         '
-        Me.HhhToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PlanToolStripMenuItem, Me.MusicToolStripMenuItem, Me.FilmingAndToolStripMenuItem, Me.StationeryToolStripMenuItem, Me.TransportToolStripMenuItem, Me.SimpleReportToolStripMenuItem, Me.BandsToolStripMenuItem, Me.AttireToolStripMenuItem})
-        Me.HhhToolStripMenuItem.Name = "HhhToolStripMenuItem"
-        Me.HhhToolStripMenuItem.Size = New System.Drawing.Size(67, 20)
-        Me.HhhToolStripMenuItem.Text = "Wedding"
+        Me.WeddingToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VenuesToolStripMenuItem, Me.MusicToolStripMenuItem, Me.FilmingAndToolStripMenuItem, Me.StationeryToolStripMenuItem, Me.TransportToolStripMenuItem, Me.SimpleReportToolStripMenuItem, Me.BandsToolStripMenuItem, Me.AttireToolStripMenuItem})
+        Me.WeddingToolStripMenuItem.Name = "WeddingToolStripMenuItem"
+        Me.WeddingToolStripMenuItem.Size = New System.Drawing.Size(67, 20)
+        Me.WeddingToolStripMenuItem.Text = "Wedding"
         '
-        'PlanToolStripMenuItem
+        'VenuesToolStripMenuItem
         '
-        Me.PlanToolStripMenuItem.Name = "PlanToolStripMenuItem"
-        Me.PlanToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
-        Me.PlanToolStripMenuItem.Text = "Venues"
+        Me.VenuesToolStripMenuItem.Name = "VenuesToolStripMenuItem"
+        Me.VenuesToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
+        Me.VenuesToolStripMenuItem.Text = "Venues"
         '
         'MusicToolStripMenuItem
         '
@@ -253,17 +253,17 @@ Partial Class Form1
         Me.pictransport.TabIndex = 10
         Me.pictransport.TabStop = False
         '
-        'picvenue2
+        'picvenue
         '
-        Me.picvenue2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.picvenue2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.picvenue2.Image = My.Resources.Resources.venue
-        Me.picvenue2.Location = New System.Drawing.Point(240, 262)
-        Me.picvenue2.Name = "picvenue2"
-        Me.picvenue2.Size = New System.Drawing.Size(123, 95)
-        Me.picvenue2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.picvenue2.TabIndex = 9
-        Me.picvenue2.TabStop = False
+        Me.picvenue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.picvenue.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.picvenue.Image = My.Resources.Resources.venue
+        Me.picvenue.Location = New System.Drawing.Point(240, 262)
+        Me.picvenue.Name = "picvenue"
+        Me.picvenue.Size = New System.Drawing.Size(123, 95)
+        Me.picvenue.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picvenue.TabIndex = 9
+        Me.picvenue.TabStop = False
         '
         'piccamera
         '
@@ -278,17 +278,17 @@ Partial Class Form1
         Me.piccamera.TabIndex = 8
         Me.piccamera.TabStop = False
         '
-        'picvenue
+        'picreport
         '
-        Me.picvenue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.picvenue.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.picvenue.Image = My.Resources.Resources.report
-        Me.picvenue.Location = New System.Drawing.Point(369, 262)
-        Me.picvenue.Name = "picvenue"
-        Me.picvenue.Size = New System.Drawing.Size(114, 95)
-        Me.picvenue.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.picvenue.TabIndex = 7
-        Me.picvenue.TabStop = False
+        Me.picreport.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.picreport.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.picreport.Image = My.Resources.Resources.report
+        Me.picreport.Location = New System.Drawing.Point(369, 262)
+        Me.picreport.Name = "picreport"
+        Me.picreport.Size = New System.Drawing.Size(114, 95)
+        Me.picreport.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.picreport.TabIndex = 7
+        Me.picreport.TabStop = False
         '
         'Form1
         '
@@ -303,9 +303,9 @@ Partial Class Form1
         Me.Controls.Add(Me.piccards)
         Me.Controls.Add(Me.picpa)
         Me.Controls.Add(Me.pictransport)
-        Me.Controls.Add(Me.picvenue2)
-        Me.Controls.Add(Me.piccamera)
         Me.Controls.Add(Me.picvenue)
+        Me.Controls.Add(Me.piccamera)
+        Me.Controls.Add(Me.picreport)
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "Form1"
@@ -320,15 +320,15 @@ Partial Class Form1
         CType(Me.piccards, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picpa, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pictransport, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.picvenue2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.piccamera, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picvenue, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.piccamera, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picreport, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents HhhToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WeddingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BirthdayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KitchenPartyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -336,13 +336,13 @@ Partial Class Form1
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents picvenue As System.Windows.Forms.PictureBox
+    Friend WithEvents picreport As System.Windows.Forms.PictureBox
     Friend WithEvents piccamera As System.Windows.Forms.PictureBox
-    Friend WithEvents picvenue2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picvenue As System.Windows.Forms.PictureBox
     Friend WithEvents pictransport As System.Windows.Forms.PictureBox
     Friend WithEvents picpa As System.Windows.Forms.PictureBox
     Friend WithEvents piccards As System.Windows.Forms.PictureBox
-    Friend WithEvents PlanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VenuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MusicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FilmingAndToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StationeryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -18,7 +18,7 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub HhhToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HhhToolStripMenuItem.Click
+    Private Sub WeddingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WeddingToolStripMenuItem.Click
 
     End Sub
 
@@ -93,9 +93,9 @@ Public Class Form1
 
     ''' <summary>
     ''' This tile shows the report image and opens the simple report; the venues page is opened by
-    ''' picvenue2.
+    ''' picvenue.
     ''' </summary>
-    Private Sub picvenue_Click(sender As Object, e As EventArgs) Handles picvenue.Click
+    Private Sub picreport_Click(sender As Object, e As EventArgs) Handles picreport.Click
         SimpleReportToolStripMenuItem_Click(sender, e)
     End Sub
 
@@ -107,8 +107,8 @@ Public Class Form1
         TransportToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub picvenue2_Click(sender As Object, e As EventArgs) Handles picvenue2.Click
-        PlanToolStripMenuItem_Click(sender, e)
+    Private Sub picvenue_Click(sender As Object, e As EventArgs) Handles picvenue.Click
+        VenuesToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub picpa_Click(sender As Object, e As EventArgs) Handles picpa.Click
@@ -119,7 +119,7 @@ Public Class Form1
         StationeryToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub PlanToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlanToolStripMenuItem.Click
+    Private Sub VenuesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VenuesToolStripMenuItem.Click
 
         Dim frmVnue As New frmVenues
         frmVnue.ShowDialog()
