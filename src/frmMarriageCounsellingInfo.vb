@@ -146,7 +146,7 @@ Public Class frmMarriageCounsellingInfo
         End If
     End Sub
 
-    Private Sub btnopenother_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnopenFilesNew.Click
+    Private Sub btnopenFilesNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnopenFilesNew.Click
         OpenAFile()
     End Sub
 

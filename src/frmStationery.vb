@@ -23,7 +23,7 @@ Public Class frmStationery
         My.Settings.stationery_website_wedding = txtLinkWebsite.Text
         My.Settings.Save()
     End Sub
-    Private Sub frmVenues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStationery_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' DateValue keeps only the date part of the saved text; a stored date that is empty or doesn't
         ' read as a date in the current culture skips parsing and leaves the picker at its default value.
         If IsDate(My.Settings.stationery_printingcards_wedding) Then
