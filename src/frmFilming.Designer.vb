@@ -39,7 +39,7 @@ Partial Class frmFilming
         Me.Label8 = New System.Windows.Forms.Label
         Me.dtbywhen = New System.Windows.Forms.DateTimePicker
         Me.btnsave = New System.Windows.Forms.Button
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button
+        Me.btngotowebsite = New System.Windows.Forms.Button
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
@@ -183,14 +183,14 @@ Partial Class frmFilming
         Me.btnsave.Text = "Save"
         Me.btnsave.UseVisualStyleBackColor = True
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(16, 233)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(218, 38)
-        Me.btngotovenueswebsite.TabIndex = 17
-        Me.btngotovenueswebsite.Text = "Go to Filming Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(16, 233)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(218, 38)
+        Me.btngotowebsite.TabIndex = 17
+        Me.btngotowebsite.Text = "Go to Filming Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'txtLinkWebsite
         '
@@ -207,7 +207,7 @@ Partial Class frmFilming
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(560, 283)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.dtbywhen)
         Me.Controls.Add(Me.Label8)
@@ -250,6 +250,6 @@ Partial Class frmFilming
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents dtbywhen As System.Windows.Forms.DateTimePicker
     Friend WithEvents btnsave As System.Windows.Forms.Button
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
 End Class

@@ -3,7 +3,7 @@
 ' only when not empty.
 Public Class frmFilming
 
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub
 

@@ -23,7 +23,7 @@ Partial Class frmMarriageCounsellingInfo
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox()
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button()
+        Me.btngotowebsite = New System.Windows.Forms.Button()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.lstfiletoopen = New System.Windows.Forms.ListBox()
         Me.txtselectedfolderOrFilepath = New System.Windows.Forms.TextBox()
@@ -44,14 +44,14 @@ Partial Class frmMarriageCounsellingInfo
         Me.txtLinkWebsite.TabIndex = 47
         Me.txtLinkWebsite.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "http://planner.example/pelroto/counselling.aspx"
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(355, 12)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(199, 38)
-        Me.btngotovenueswebsite.TabIndex = 46
-        Me.btngotovenueswebsite.Text = "Go to Marriage Counselling Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(355, 12)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(199, 38)
+        Me.btngotowebsite.TabIndex = 46
+        Me.btngotowebsite.Text = "Go to Marriage Counselling Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'lstfiletoopen
         '
@@ -138,7 +138,7 @@ Partial Class frmMarriageCounsellingInfo
         Me.Controls.Add(Me.txtselectedfolderOrFilepath)
         Me.Controls.Add(Me.lstfiletoopen)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Name = "frmMarriageCounsellingInfo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Marriage Counselling Info"
@@ -147,7 +147,7 @@ Partial Class frmMarriageCounsellingInfo
 
     End Sub
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents lstfiletoopen As System.Windows.Forms.ListBox
     Friend WithEvents txtselectedfolderOrFilepath As System.Windows.Forms.TextBox

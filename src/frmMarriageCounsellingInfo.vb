@@ -10,7 +10,7 @@ Public Class frmMarriageCounsellingInfo
     ''' The link is saved before launching so an edited link comes back on the next load; the box's
     ''' current text, not the stored setting, is passed to the browser process.
     ''' </summary>
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         savemysettings(1) 'maybe the user has updated the link
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub

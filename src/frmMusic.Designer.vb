@@ -43,7 +43,7 @@ Partial Class frmMusic
         Me.Label10 = New System.Windows.Forms.Label
         Me.dtfinalreviewdate = New System.Windows.Forms.DateTimePicker
         Me.btnsave = New System.Windows.Forms.Button
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button
+        Me.btngotowebsite = New System.Windows.Forms.Button
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
@@ -221,14 +221,14 @@ Partial Class frmMusic
         Me.btnsave.Text = "Save"
         Me.btnsave.UseVisualStyleBackColor = True
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(16, 285)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(218, 38)
-        Me.btngotovenueswebsite.TabIndex = 21
-        Me.btngotovenueswebsite.Text = "Go to Music Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(16, 285)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(218, 38)
+        Me.btngotowebsite.TabIndex = 21
+        Me.btngotowebsite.Text = "Go to Music Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'txtLinkWebsite
         '
@@ -245,7 +245,7 @@ Partial Class frmMusic
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(560, 335)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.dtfinalreviewdate)
         Me.Controls.Add(Me.Label10)
@@ -296,6 +296,6 @@ Partial Class frmMusic
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents dtfinalreviewdate As System.Windows.Forms.DateTimePicker
     Friend WithEvents btnsave As System.Windows.Forms.Button
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
 End Class

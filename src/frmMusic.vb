@@ -2,7 +2,7 @@
 ' savemysettings writes them back; dates are stored as text and parsed back only when not empty.
 Public Class frmMusic
 
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub
 

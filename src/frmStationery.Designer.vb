@@ -26,7 +26,7 @@ Partial Class frmStationery
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.btnsave = New System.Windows.Forms.Button
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button
+        Me.btngotowebsite = New System.Windows.Forms.Button
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
@@ -79,14 +79,14 @@ Partial Class frmStationery
         Me.btnsave.Text = "Save"
         Me.btnsave.UseVisualStyleBackColor = True
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(20, 310)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(218, 38)
-        Me.btngotovenueswebsite.TabIndex = 13
-        Me.btngotovenueswebsite.Text = "Go to Music Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(20, 310)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(218, 38)
+        Me.btngotowebsite.TabIndex = 13
+        Me.btngotowebsite.Text = "Go to Music Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'txtLinkWebsite
         '
@@ -229,7 +229,7 @@ Partial Class frmStationery
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -246,7 +246,7 @@ Partial Class frmStationery
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents btnsave As System.Windows.Forms.Button
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox

@@ -4,7 +4,7 @@
 ' and parsed back on load, so saved values must stay readable as dates.
 Public Class frmStationery
 
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         ' Hands the link box text to the browser as its command-line argument.
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub

@@ -45,7 +45,7 @@ Partial Class frmTransport
         Me.Label11 = New System.Windows.Forms.Label
         Me.dtfinalreviewdate = New System.Windows.Forms.DateTimePicker
         Me.btnsave = New System.Windows.Forms.Button
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button
+        Me.btngotowebsite = New System.Windows.Forms.Button
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
@@ -239,14 +239,14 @@ Partial Class frmTransport
         Me.btnsave.Text = "Save"
         Me.btnsave.UseVisualStyleBackColor = True
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(16, 311)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(218, 38)
-        Me.btngotovenueswebsite.TabIndex = 23
-        Me.btngotovenueswebsite.Text = "Go to Transport Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(16, 311)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(218, 38)
+        Me.btngotowebsite.TabIndex = 23
+        Me.btngotowebsite.Text = "Go to Transport Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'txtLinkWebsite
         '
@@ -263,7 +263,7 @@ Partial Class frmTransport
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(560, 361)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.dtfinalreviewdate)
         Me.Controls.Add(Me.Label11)
@@ -318,6 +318,6 @@ Partial Class frmTransport
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents dtfinalreviewdate As System.Windows.Forms.DateTimePicker
     Friend WithEvents btnsave As System.Windows.Forms.Button
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
 End Class

@@ -3,7 +3,7 @@
 ' empty.
 Public Class frmTransport
 
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub
 

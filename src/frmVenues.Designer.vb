@@ -32,7 +32,7 @@ Partial Class frmVenues
         Me.Label4 = New System.Windows.Forms.Label
         Me.txtpersonincharge = New System.Windows.Forms.TextBox
         Me.btnsave = New System.Windows.Forms.Button
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button
+        Me.btngotowebsite = New System.Windows.Forms.Button
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
@@ -119,14 +119,14 @@ Partial Class frmVenues
         Me.btnsave.Text = "Save"
         Me.btnsave.UseVisualStyleBackColor = True
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(16, 155)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(218, 38)
-        Me.btngotovenueswebsite.TabIndex = 10
-        Me.btngotovenueswebsite.Text = "Go to Venues Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(16, 155)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(218, 38)
+        Me.btngotowebsite.TabIndex = 10
+        Me.btngotowebsite.Text = "Go to Venues Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'txtLinkWebsite
         '
@@ -143,7 +143,7 @@ Partial Class frmVenues
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(560, 205)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.txtpersonincharge)
         Me.Controls.Add(Me.Label4)
@@ -172,6 +172,6 @@ Partial Class frmVenues
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents txtpersonincharge As System.Windows.Forms.TextBox
     Friend WithEvents btnsave As System.Windows.Forms.Button
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
 End Class

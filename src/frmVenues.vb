@@ -2,7 +2,7 @@
 ' savemysettings writes them back; the indoor check box is stored as its Checked text.
 Public Class frmVenues
 
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub
 

@@ -3,7 +3,7 @@
 ' default, so the picker is set from it only once it holds a date.
 Public Class frmWeddingBand
 
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub
 

@@ -32,7 +32,7 @@ Partial Class frmWeddingAttire
         Me.Label7 = New System.Windows.Forms.Label
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
         Me.txtLinkWebsite = New System.Windows.Forms.TextBox
-        Me.btngotovenueswebsite = New System.Windows.Forms.Button
+        Me.btngotowebsite = New System.Windows.Forms.Button
         Me.btnsave = New System.Windows.Forms.Button
         Me.Label5 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
@@ -150,14 +150,14 @@ Partial Class frmWeddingAttire
         Me.txtLinkWebsite.TabIndex = 45
         Me.txtLinkWebsite.Text = vbCrLf & "http://planner-site.example/adverts.aspx"
         '
-        'btngotovenueswebsite
+        'btngotowebsite
         '
-        Me.btngotovenueswebsite.Location = New System.Drawing.Point(15, 385)
-        Me.btngotovenueswebsite.Name = "btngotovenueswebsite"
-        Me.btngotovenueswebsite.Size = New System.Drawing.Size(218, 38)
-        Me.btngotovenueswebsite.TabIndex = 44
-        Me.btngotovenueswebsite.Text = "Go to Music Website"
-        Me.btngotovenueswebsite.UseVisualStyleBackColor = True
+        Me.btngotowebsite.Location = New System.Drawing.Point(15, 385)
+        Me.btngotowebsite.Name = "btngotowebsite"
+        Me.btngotowebsite.Size = New System.Drawing.Size(218, 38)
+        Me.btngotowebsite.TabIndex = 44
+        Me.btngotowebsite.Text = "Go to Music Website"
+        Me.btngotowebsite.UseVisualStyleBackColor = True
         '
         'btnsave
         '
@@ -423,7 +423,7 @@ Partial Class frmWeddingAttire
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.txtLinkWebsite)
-        Me.Controls.Add(Me.btngotovenueswebsite)
+        Me.Controls.Add(Me.btngotowebsite)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
@@ -446,7 +446,7 @@ Partial Class frmWeddingAttire
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents txtLinkWebsite As System.Windows.Forms.TextBox
-    Friend WithEvents btngotovenueswebsite As System.Windows.Forms.Button
+    Friend WithEvents btngotowebsite As System.Windows.Forms.Button
     Friend WithEvents btnsave As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -170,7 +170,7 @@ Public Class frmWeddingAttire
     ''' Starts Internet Explorer with the text box contents as its argument, so the link it opens is
     ''' whatever the box holds at that moment.
     ''' </summary>
-    Private Sub btngotovenueswebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotovenueswebsite.Click
+    Private Sub btngotowebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngotowebsite.Click
         System.Diagnostics.Process.Start("iexplore.exe", txtLinkWebsite.Text)
     End Sub
 End Class
