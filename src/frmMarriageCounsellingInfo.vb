@@ -41,8 +41,6 @@ Public Class frmMarriageCounsellingInfo
     Sub OpenAFile()
 
         Dim fd As OpenFileDialog = New OpenFileDialog()
-        Dim strFileName As String
-        Dim strCurrentLocation As String = fd.InitialDirectory.ToString
         If fd.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If fd.Filter <> "*.txt" Or fd.Filter <> "*.jpeg" Or fd.Filter <> "*.bmp" Then
                 With fd
@@ -65,8 +63,6 @@ Public Class frmMarriageCounsellingInfo
     Sub OpenAFileGivenPath(ByVal givenpath As String)
 
         Dim fd As OpenFileDialog = New OpenFileDialog()
-        Dim strFileName As String
-        Dim strCurrentLocation As String = fd.InitialDirectory.ToString
         fd.FileName = givenpath
         If fd.Filter <> "*.txt" Or fd.Filter <> "*.jpeg" Or fd.Filter <> "*.bmp" Then
             With fd
@@ -110,11 +106,11 @@ Public Class frmMarriageCounsellingInfo
     Private Sub frmMarriageCounsellingInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only non-empty saved values replace the box contents, so on first run the designer's
         ' default link stays.
-        If My.Settings.counselling_folderlocation.ToString.Length > 0 Then
-            txtselectedfolderOrFilepath.Text = My.Settings.counselling_folderlocation.ToString
+        If My.Settings.counselling_folderlocation.Length > 0 Then
+            txtselectedfolderOrFilepath.Text = My.Settings.counselling_folderlocation
         End If
-        If My.Settings.counselling_website.ToString.Length > 0 Then
-            txtLinkWebsite.Text = My.Settings.counselling_website.ToString
+        If My.Settings.counselling_website.Length > 0 Then
+            txtLinkWebsite.Text = My.Settings.counselling_website
         End If
 
 

@@ -41,8 +41,8 @@ Public Class frmStationery
 
         TextBox7.Text = My.Settings.stationery_programofevents_wedding
         ' An empty saved link leaves the designer's default link in place.
-        If Not My.Settings.stationery_website_wedding.ToString = String.Empty Then
-            txtLinkWebsite.Text = My.Settings.stationery_website_wedding.ToString
+        If Not My.Settings.stationery_website_wedding = String.Empty Then
+            txtLinkWebsite.Text = My.Settings.stationery_website_wedding
         End If
         calculatePercentageStatus()
     End Sub

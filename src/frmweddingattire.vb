@@ -106,8 +106,8 @@ Public Class frmWeddingAttire
 
         TextBox14.Text = My.Settings.attire_bridalshops
         TextBox13.Text = My.Settings.attire_contactsatbridalshops
-        If My.Settings.attire_website_wedding.ToString <> String.Empty Then
-            txtLinkWebsite.Text = My.Settings.attire_website_wedding.ToString
+        If My.Settings.attire_website_wedding <> String.Empty Then
+            txtLinkWebsite.Text = My.Settings.attire_website_wedding
         End If
 
     End Sub
@@ -154,16 +154,16 @@ Public Class frmWeddingAttire
         End If
 
 
-        Dim result_1 As Single
+        Dim percentage As Single
 
 
         ' Divides by a fixed total of 7 items. For example, 3 done gives 3 / 7 * 100 ≈ 42.86,
         ' which becomes 43 when converted to the bar's Integer Value, and all 7 give 100.
-        result_1 = total_done / 7.0 * 100.0
+        percentage = total_done / 7.0 * 100.0
 
-        ProgressBar1.Value = result_1
+        ProgressBar1.Value = percentage
 
-        Return result_1
+        Return percentage
     End Function
 
     ''' <summary>
