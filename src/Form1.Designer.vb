@@ -37,8 +37,8 @@ Partial Class Form1
         Me.BirthdayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KitchenPartyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OtherFunctionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.picWeddingAttire = New System.Windows.Forms.PictureBox()
@@ -63,7 +63,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.WeddingToolStripMenuItem, Me.BirthdayToolStripMenuItem, Me.KitchenPartyToolStripMenuItem, Me.OtherFunctionToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.WeddingToolStripMenuItem, Me.BirthdayToolStripMenuItem, Me.KitchenPartyToolStripMenuItem, Me.OtherFunctionToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(863, 24)
@@ -159,18 +159,18 @@ Partial Class Form1
         Me.OtherFunctionToolStripMenuItem.Text = "Other-Function"
         Me.OtherFunctionToolStripMenuItem.Visible = False
         '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        '
         'AboutToolStripMenuItem
         '
-        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem1})
         Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
-        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.AboutToolStripMenuItem.Text = "Help"
-        '
-        'AboutToolStripMenuItem1
-        '
-        Me.AboutToolStripMenuItem1.Name = "AboutToolStripMenuItem1"
-        Me.AboutToolStripMenuItem1.Size = New System.Drawing.Size(107, 22)
-        Me.AboutToolStripMenuItem1.Text = "About"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'Label1
         '
@@ -333,8 +333,8 @@ Partial Class Form1
     Friend WithEvents BirthdayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KitchenPartyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OtherFunctionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents picreport As System.Windows.Forms.PictureBox
     Friend WithEvents piccamera As System.Windows.Forms.PictureBox

@@ -53,7 +53,7 @@ Public Class Form1
     ''' A form shown with ShowDialog is not disposed when it closes, hence the explicit Dispose
     ''' after it returns. Every page handler below keeps the same order: create, show, dispose.
     ''' </summary>
-    Private Sub AboutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem1.Click
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         Dim frmAbout As New AboutBox1
         frmAbout.ShowDialog()
         frmAbout.Dispose()
